@@ -1,0 +1,237 @@
+Imports System.Data.OleDb
+Imports System.Globalization
+Imports System.IO
+
+Public Class BankKbcImportData
+    ''' <summary>
+    ''' Reads the first line only to detect the format by its number of ';'-separated fields: 18
+    ''' means KBC, 7 means Keytrade, and any other count imports nothing. The reader is passed on
+    ''' after that line, so the header row is never inserted.
+    ''' </summary>
+    Public Shared Function ImportFile(ByVal filepath As String, ByVal connectionstring As String)
+        Dim returnvalue As Object
+
+        Dim str As StreamReader
+        Dim line As String
+        str = New StreamReader(filepath)
+        line = str.ReadLine
+        Dim splits() As String = line.Split(";")
+
+        Select Case splits.Length
+            Case 18
+                'KBC
+                ImportKbcFile(str, connectionstring)
+            Case 7
+                'Keytrade
+                ImportKeytradeFile(str, connectionstring)
+        End Select
+
+        Return returnvalue
+    End Function
+
+    Public Shared Function ImportKbcFile(stream As StreamReader, connectionString As String)
+        Dim SqlStatement As String
+
+        ' Holds 51 rows (indexes 0 to 50). A 52nd non-empty line throws, and the outer Catch
+        ' returns False before any row is inserted.
+        Dim allDocuments(50) As String
+        Dim line As String
+        Dim i As Integer
+        i = 0
+        Try
+            While Not stream.EndOfStream()
+                line = stream.ReadLine
+                Dim SplitedLine As String = AddLine(line.Split(";"))
+                If SplitedLine IsNot Nothing And SplitedLine <> "" Then
+                    allDocuments(i) = SplitedLine
+                    i = i + 1
+                End If
+            End While
+            stream.Close()
+            'insert Row
+            Dim insert As String
+            Dim values As String
+            insert = "insert into tbl_COPFIM_TRNKBC_KBC "
+            values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
+
+            Using dbConnection = New OleDbConnection(connectionString)
+                dbConnection.Open()
+                For Each line In allDocuments
+                    If line <> "" Then
+                        SqlStatement = insert & values & " VALUES " & line
+                        Dim cmd As OleDbCommand = dbConnection.CreateCommand
+                        cmd.CommandText = SqlStatement
+                        ' A failing insert is swallowed for that row only, so the remaining rows
+                        ' are still inserted and the function returns True.
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Catch ex As Exception
+                            Dim errorText As String
+                            errorText = ex.ToString
+                        End Try
+                    End If
+                Next
+                dbConnection.Close()
+            End Using
+
+        Catch ex As Exception
+            Return False
+        End Try
+
+        Return True
+    End Function
+
+    Public Shared Function ImportKeytradeFile(stream As StreamReader, connectionString As String)
+        Dim SqlStatement As String
+
+        Dim allDocuments(50) As String
+        Dim line As String
+        Dim i As Integer
+        i = 0
+        Try
+            While Not stream.EndOfStream()
+                line = stream.ReadLine
+                ' Data lines are split on commas here, although the header was counted on
+                ' semicolons.
+                Dim SplitedLine As String = AddLine(line.Split(","))
+                If SplitedLine <> "" Then
+                    allDocuments(i) = SplitedLine
+                    i = i + 1
+                End If
+            End While
+            stream.Close()
+            'insert Row
+            Dim insert As String
+            Dim values As String
+            insert = "insert into tbl_COPFIM_TRNKBC_KBC "
+            values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
+
+            Using dbConnection = New OleDbConnection(connectionString)
+                dbConnection.Open()
+                For Each line In allDocuments
+                    If line <> "" Then
+                        SqlStatement = insert & values & " VALUES " & line
+                        Dim cmd As OleDbCommand = dbConnection.CreateCommand
+                        cmd.CommandText = SqlStatement
+                        ' Unlike the KBC import, a failing insert ends the whole import with
+                        ' False, and rows inserted before it stay in the table.
+                        cmd.ExecuteNonQuery()
+                    End If
+                Next
+                dbConnection.Close()
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+
+        Return True
+    End Function
+
+    Private Shared Function AddLine(velden() As Object) As Object
+        Dim insert As String
+        Dim values As String
+        Dim returnValue As String
+        insert = "insert into tbl_COPFIM_TRNKBC_KBC "
+        values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, ""Rekening tegenpartij"" ," & """Naam tegenpartij""" & ", ""BIC code tegenpartij""" & ", ""Adres tegenpartij""" & ", ""gestructureerde mededeling""" & ", ""vrije mededeling"")"
+        returnValue = ""
+        Dim counter As Integer = 0
+        Dim sequence As String = "'"
+        For Each veld In velden
+            counter = counter + 1
+            ' Only the first 18 fields are used and extra fields are dropped. Their order must
+            ' match the 18 columns in the insert list.
+            If counter < 19 Then
+                If counter > 1 Then
+                    returnValue = returnValue & " , "
+                End If
+                Select Case counter
+                    Case 1
+                        ' A 16-character account number is written in four-character groups, e.g.
+                        ' "BE68539007547034" becomes 'BE68 5390 0754 7034'.
+                        If veld.ToString.Length = 16 Then
+                            Dim part1, part2, part3, part4 As String
+                            part1 = veld.ToString.Substring(0, 4)
+                            part2 = veld.ToString.Substring(4, 4)
+                            part3 = veld.ToString.Substring(8, 4)
+                            part4 = veld.ToString.Substring(12, 4)
+                            returnValue = returnValue & sequence & part1 & " " & part2 & " " & part3 & " " & part4 & sequence
+                        Else
+                            returnValue = returnValue & sequence & EscapeQuotes(Trim(veld)) & sequence
+                        End If
+                    Case 5
+                        returnValue = returnValue & GetNumber(Trim(veld))
+                    Case 7
+                        Dim tmp As String
+                        ' Double quotes are removed, and the text is cut to 255 characters.
+                        tmp = GetSpecialString2(veld)
+                        If tmp.Length <= 255 Then
+                            returnValue = returnValue & sequence & EscapeQuotes(GetSpecialString2(veld)) & sequence
+                        Else
+                            returnValue = returnValue & sequence & EscapeQuotes(Left(GetSpecialString2(veld), 255)) & sequence
+                        End If
+                    ' Amounts accept a comma as the decimal sign, and a blank amount becomes 0.
+                    Case 9
+                        returnValue = returnValue + GetValuta(veld)
+                    Case 10
+                        returnValue = returnValue + GetValuta(veld)
+                    Case 11
+                        returnValue = returnValue + GetValuta(veld)
+                    Case 12
+                        returnValue = returnValue + GetValuta(veld)
+                    Case 18
+                        returnValue = returnValue & sequence & EscapeQuotes(GetSpecialString2(veld)) & sequence
+                    Case Else
+                        returnValue = returnValue & sequence & EscapeQuotes(Trim(veld)) & sequence
+                End Select
+            End If
+        Next
+        ' An empty row, or one made of a single empty field, returns "" so the callers skip it.
+        If (returnValue = "" Or returnValue = "''" Or returnValue = """""") Then
+            Return ""
+        Else
+            Return "(" & returnValue & ")"
+        End If
+    End Function
+
+    Private Shared Function EscapeQuotes(ByVal value As String) As String
+        ' Doubling single quotes keeps a value inside its '...' literal in the generated SQL.
+        Return Replace(value, "'", "''")
+    End Function
+
+    Private Shared Function GetDatum(ByVal value As String) As Object
+        Return value
+    End Function
+
+    Private Shared Function GetValuta(ByVal value As String) As Object
+        Dim returnValue As String
+        ' E.g. "-12,50" becomes "-12.50" and is written unquoted. Text that still does not parse
+        ' is written as a quoted string.
+        returnValue = Replace(value, ",", ".")
+        If value.Trim = "" Then
+            returnValue = "0"
+        End If
+        Return GetNumber(returnValue)
+    End Function
+
+    Private Shared Function GetNumber(ByVal value As String) As String
+        Dim number As Decimal
+        ' Invariant culture makes the dot the only decimal sign, both when parsing and when
+        ' writing the SQL literal.
+        If Decimal.TryParse(value.Trim(), NumberStyles.Float, CultureInfo.InvariantCulture, number) Then
+            Return number.ToString(CultureInfo.InvariantCulture)
+        End If
+        Return "'" & EscapeQuotes(value.Trim()) & "'"
+    End Function
+
+    Private Shared Function GetSpecialString(ByVal value As String) As Object
+        Dim returnValue As String
+        returnValue = value.Replace("""", "")
+        Return returnValue
+    End Function
+
+    Private Shared Function GetSpecialString2(ByVal value As String) As Object
+        Dim returnValue As String
+        returnValue = value.Replace("""", "")
+        Return returnValue
+    End Function
+End Class
