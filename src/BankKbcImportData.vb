@@ -20,10 +20,10 @@ Public Class BankKbcImportData
         Select Case splits.Length
             Case 18
                 'KBC
-                ImportKbcFile(str, connectionstring)
+                returnvalue = ImportKbcFile(str, connectionstring)
             Case 7
                 'Keytrade
-                ImportKeytradeFile(str, connectionstring)
+                returnvalue = ImportKeytradeFile(str, connectionstring)
         End Select
 
         Return returnvalue

@@ -58,11 +58,11 @@ Partial Class KbcMain
         Me.AdresTegenpartijDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.GestructureerdeMededelingDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.VrijeMededelingDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataSetMisFIIM1 = New misFIMDataSet.DataSetMisFIIM()
+        Me.DataSetMisFIIM1 = New mis.NET.Framework.misFIM_KBC_Transfers()
         Me.MisFIM_KBC_Transfers = New mis.NET.Framework.misFIM_KBC_Transfers()
         Me.Tbl_COPFIM_TRNKBC_KBCTableAdapter = New mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter()
         Me.MisFIMKBCTransfersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.CopfiM_TRNKBC_KBCTableAdapter1 = New misFIMDataSet.DataSetMisFIIMTableAdapters.COPFIM_TRNKBC_KBCTableAdapter()
+        Me.CopfiM_TRNKBC_KBCTableAdapter1 = New mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer1.Panel1.SuspendLayout()
@@ -229,7 +229,7 @@ Partial Class KbcMain
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeight = 29
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.KBCIDDataGridViewTextBoxColumn, Me.RekeningNummerDataGridViewTextBoxColumn, Me.RubrieknaamDataGridViewTextBoxColumn, Me.NaamDataGridViewTextBoxColumn, Me.MuntDataGridViewTextBoxColumn, Me.AfschriftnummerDataGridViewTextBoxColumn, Me.DatumDataGridViewTextBoxColumn, Me.OmschrijvingDataGridViewTextBoxColumn, Me.ValutaDataGridViewTextBoxColumn, Me.BedragDataGridViewTextBoxColumn, Me.SaldoDataGridViewTextBoxColumn, Me.KBCArchivedDataGridViewCheckBoxColumn, Me.CreditDataGridViewTextBoxColumn, Me.DebetDataGridViewTextBoxColumn, Me.RekeningTegenpartijDataGridViewTextBoxColumn, Me.NaamTegenpartijDataGridViewTextBoxColumn, Me.BICCodeTegenpartijDataGridViewTextBoxColumn, Me.AdresTegenpartijDataGridViewTextBoxColumn, Me.GestructureerdeMededelingDataGridViewTextBoxColumn, Me.VrijeMededelingDataGridViewTextBoxColumn})
-        Me.DataGridView1.DataMember = "COPFIM_TRNKBC_KBC"
+        Me.DataGridView1.DataMember = "tbl_COPFIM_TRNKBC_KBC"
         Me.DataGridView1.DataSource = Me.DataSetMisFIIM1
         Me.DataGridView1.Location = New System.Drawing.Point(5, 64)
         Me.DataGridView1.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
@@ -438,8 +438,8 @@ Partial Class KbcMain
         '
         'MisFIMKBCTransfersBindingSource
         '
-        Me.MisFIMKBCTransfersBindingSource.DataMember = "COPFIM_TRNKBC_KBC"
-        Me.MisFIMKBCTransfersBindingSource.DataSource = GetType(misFIMDataSet.DataSetMisFIIM)
+        Me.MisFIMKBCTransfersBindingSource.DataMember = "tbl_COPFIM_TRNKBC_KBC"
+        Me.MisFIMKBCTransfersBindingSource.DataSource = GetType(mis.NET.Framework.misFIM_KBC_Transfers)
         '
         'CopfiM_TRNKBC_KBCTableAdapter1
         '
@@ -491,8 +491,8 @@ Partial Class KbcMain
     Friend WithEvents cbRekeningNummers As System.Windows.Forms.ComboBox
     Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnRefresh As Button
-    Friend WithEvents CopfiM_TRNKBC_KBCTableAdapter1 As misFIMDataSet.DataSetMisFIIMTableAdapters.COPFIM_TRNKBC_KBCTableAdapter
-    Friend WithEvents DataSetMisFIIM1 As misFIMDataSet.DataSetMisFIIM
+    Friend WithEvents CopfiM_TRNKBC_KBCTableAdapter1 As mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter
+    Friend WithEvents DataSetMisFIIM1 As mis.NET.Framework.misFIM_KBC_Transfers
     Friend WithEvents KBCIDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents RekeningNummerDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents RubrieknaamDataGridViewTextBoxColumn As DataGridViewTextBoxColumn

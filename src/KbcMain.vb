@@ -10,7 +10,7 @@ Public Class KbcMain
         Dim SaveFileDialog1 As New SaveFileDialog
 
         ' default file extension 
-        SaveFileDialog1.DefaultExt = "'txt"
+        SaveFileDialog1.DefaultExt = "txt"
 
         ' provide file filter 
         SaveFileDialog1.Filter = "Text files (*.txt) | *.txt | All files | *.*"
@@ -94,7 +94,7 @@ Public Class KbcMain
         Me.Tbl_COPFIM_TRNKBC_KBCTableAdapter.Connection.ConnectionString = ConnectionString
 
         Me.CopfiM_TRNKBC_KBCTableAdapter1.Connection.ConnectionString = ConnectionString
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.Fill(Me.DataSetMisFIIM1.COPFIM_TRNKBC_KBC)
+        Me.CopfiM_TRNKBC_KBCTableAdapter1.Fill(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC)
 
 
         downloadFolder = getDownloadsFolder()
@@ -122,8 +122,8 @@ Public Class KbcMain
 
         AddHandler fileWatcher.Changed, AddressOf OnDirectoryChange
 
-        Me.rekeningNummers = (From transaction As misFIMDataSet.DataSetMisFIIM.COPFIM_TRNKBC_KBCRow
-                              In Me.DataSetMisFIIM1.COPFIM_TRNKBC_KBC
+        Me.rekeningNummers = (From transaction As misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCRow
+                              In Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC
                               Select transaction.RekeningNummer).Distinct.ToList
 
         Me.cbRekeningNummers.DataSource = rekeningNummers
@@ -138,8 +138,8 @@ Public Class KbcMain
 
     Private Sub AddFileToListBox(ByVal fullPathname As String)
 
-        Dim splitstring() As String = fullPathname.Split("\", StringSplitOptions.None)
-        Dim extension = splitstring.Last.Split(".", StringSplitOptions.None).Last
+        Dim splitstring() As String = fullPathname.Split({IO.Path.DirectorySeparatorChar}, StringSplitOptions.None)
+        Dim extension = splitstring.Last.Split({"."}, StringSplitOptions.None).Last
         If extension = "csv" Then
             ListBoxDownloads.Items.Add(splitstring.Last)
         End If
@@ -366,7 +366,7 @@ Public Class KbcMain
     Private Sub cbRekeningNummers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbRekeningNummers.SelectedIndexChanged
         Dim updatedBox As ComboBox = CType(sender, ComboBox)
 
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.FillByRekeningNummer(Me.DataSetMisFIIM1.COPFIM_TRNKBC_KBC, updatedBox.SelectedValue)
+        Me.CopfiM_TRNKBC_KBCTableAdapter1.FillByRekeningNummer(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC, updatedBox.SelectedValue)
 
     End Sub
 

@@ -1356,3 +1356,160 @@ Public Class misFIM_KBC_Transfers
         End Property
     End Class
 End Class
+
+Namespace misFIM_KBC_TransfersTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Partial Public Class tbl_COPFIM_TRNKBC_KBCTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const SelectColumns As String = "SELECT KBC_ID, RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, KBC_Archived, Credit, Debet, [Rekening tegenpartij], [Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling] FROM tbl_COPFIM_TRNKBC_KBC"
+        
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO tbl_COPFIM_TRNKBC_KBC (RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, KBC_Archived, Credit, Debet, [Rekening tegenpartij], [Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling]) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            For Each column As String In New String() {"RekeningNummer", "Rubrieknaam", "Naam", "Munt", "Afschriftnummer", "Datum", "Omschrijving", "Valuta", "Bedrag", "Saldo", "KBC_Archived", "Credit", "Debet", "Rekening_tegenpartij", "Naam_tegenpartij", "BIC_code_tegenpartij", "Adres_tegenpartij", "gestructureerde_mededeling", "vrije_mededeling"}
+                Me._adapter.InsertCommand.Parameters.AddWithValue(column, Global.System.DBNull.Value)
+            Next
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = Global.mis.NET.Framework.My.MySettings.Default.misFIMConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = SelectColumns
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = SelectColumns & " WHERE (RekeningNummer = ?)"
+            Me._commandCollection(1).Parameters.AddWithValue("RekeningNummer", Global.System.DBNull.Value)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCDataTable = New misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByRekeningNummer(ByVal dataTable As misFIM_KBC_Transfers.tbl_COPFIM_TRNKBC_KBCDataTable, ByVal RekeningNummer As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (RekeningNummer Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(RekeningNummer,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal RekeningNummer As String, ByVal Rubrieknaam As String, ByVal Naam As String, ByVal Munt As String, ByVal Afschriftnummer As Integer, ByVal Datum As Date, ByVal Omschrijving As String, ByVal Valuta As Date, ByVal Bedrag As Decimal, ByVal Saldo As Decimal, ByVal KBC_Archived As Boolean, ByVal Credit As Decimal, ByVal Debet As Decimal, ByVal Rekening_tegenpartij As String, ByVal Naam_tegenpartij As String, ByVal BIC_code_tegenpartij As String, ByVal Adres_tegenpartij As String, ByVal gestructureerde_mededeling As String, ByVal vrije_mededeling As String) As Integer
+            Dim values() As Object = New Object() {RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, KBC_Archived, Credit, Debet, Rekening_tegenpartij, Naam_tegenpartij, BIC_code_tegenpartij, Adres_tegenpartij, gestructureerde_mededeling, vrije_mededeling}
+            For i As Integer = 0 To values.Length - 1
+                Me.Adapter.InsertCommand.Parameters(i).Value = If(values(i), Global.System.DBNull.Value)
+            Next
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+End Namespace
