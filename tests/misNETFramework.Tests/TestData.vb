@@ -15,6 +15,14 @@ Public Class TestData
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Public ReadOnly Downloads As String = Path.Combine(Folder, "Downloads")
 
+    ''' <summary>
+    ''' Connects to the display before any test uses the database, as the program does at its start:
+    ''' under Mono a first X connection made after the SQLite work of other tests now and then fails.
+    ''' </summary>
+    Shared Sub New()
+        Call New Form().Dispose()
+    End Sub
+
     Public Sub New()
         Directory.CreateDirectory(Downloads)
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
