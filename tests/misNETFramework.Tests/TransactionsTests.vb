@@ -1,5 +1,4 @@
 Imports mis.NET.Framework
-Imports mis.NET.Framework.misFIM_KBC_TransfersTableAdapters
 
 Public Class TransactionsTests
     Implements IDisposable
@@ -36,7 +35,7 @@ Public Class TransactionsTests
 
     <Fact>
     Public Sub GetDataReturnsAllRowsWithTheirValues()
-        Dim rows = New tbl_COPFIM_TRNKBC_KBCTableAdapter().GetData()
+        Dim rows = data.Stored()
         Assert.Equal({"Eerste", "Tweede", "Derde"}, rows.Select(Function(row) row.Naam))
         Dim first = rows(0)
         Assert.Equal(#1/2/2023#, first.Datum)
