@@ -91,9 +91,7 @@ Public Class BankKbcImportData
         Try
             While Not stream.EndOfStream()
                 line = stream.ReadLine
-                ' Data lines are split on commas here, although the header was counted on
-                ' semicolons.
-                Dim SplitedLine As String = AddLine(line.Split(","))
+                Dim SplitedLine As String = AddLine(line.Split(";"))
                 If SplitedLine <> "" Then
                     allDocuments(i) = SplitedLine
                     i = i + 1

@@ -12,7 +12,7 @@ Public Class DownloadsTests
     End Function
 
     Private Shared Function KeytradeRow(ByVal naam As String) As String
-        Return "BE11 2222 3333 4444,Keytrade," & naam & ",EUR,5,03/01/2023,Aankoop,03/01/2023,-1.5,10,0,-1.5,,,,,,vrij"
+        Return "BE55666677778888;Beleggingsrekening;" & naam & ";EUR;12;10/01/2024;Aankoop aandelen;10/01/2024;-1000,50;8999,50;0;-1000,50;;;;;;order 1"
     End Function
 
     <Fact>
@@ -62,8 +62,9 @@ Public Class DownloadsTests
         Assert.True(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
         Dim rows = data.Stored()
         Assert.Equal({"Eerste", "Tweede"}, rows.Select(Function(row) row.Naam))
-        Assert.Equal("BE11 2222 3333 4444", rows(0).RekeningNummer)
-        Assert.Equal(-1.5D, rows(0).Bedrag)
+        Assert.Equal("BE55 6666 7777 8888", rows(0).RekeningNummer)
+        Assert.Equal(-1000.5D, rows(0).Bedrag)
+        Assert.Equal(8999.5D, rows(0).Saldo)
     End Sub
 
     <Fact>
@@ -82,7 +83,7 @@ Public Class DownloadsTests
 
     <Fact>
     Public Sub KeytradeImportStopsAtAFailingInsertAndKeepsTheRowsBefore()
-        Dim file As String = data.Download("keytrade.csv", KeytradeHeader, KeytradeRow("Eerste"), "te,kort", KeytradeRow("Derde"))
+        Dim file As String = data.Download("keytrade.csv", KeytradeHeader, KeytradeRow("Eerste"), "te;kort", KeytradeRow("Derde"))
         Assert.False(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
         Assert.Equal({"Eerste"}, data.Stored().Select(Function(row) row.Naam))
     End Sub
