@@ -15,7 +15,7 @@ Public Class BankKbcImportData
         Dim line As String
         str = New StreamReader(filepath)
         line = str.ReadLine
-        Dim splits() As String = line.Split(";")
+        Dim splits() As String = Split(line, ";")
 
         Select Case splits.Length
             Case 18
@@ -25,16 +25,16 @@ Public Class BankKbcImportData
                 'Keytrade
                 returnvalue = ImportKeytradeFile(str, connectionstring)
         End Select
+        str.Close()
 
         Return returnvalue
     End Function
 
     Public Shared Function ImportKbcFile(stream As StreamReader, connectionString As String)
         Dim SqlStatement As String
+        Dim errorText As String = Nothing
 
-        ' Holds 51 rows (indexes 0 to 50). A 52nd non-empty line throws, and the outer Catch
-        ' returns False before any row is inserted.
-        Dim allDocuments(50) As String
+        Dim allDocuments As New List(Of String)
         Dim line As String
         Dim i As Integer
         i = 0
@@ -43,7 +43,7 @@ Public Class BankKbcImportData
                 line = stream.ReadLine
                 Dim SplitedLine As String = AddLine(line.Split(";"))
                 If SplitedLine IsNot Nothing And SplitedLine <> "" Then
-                    allDocuments(i) = SplitedLine
+                    allDocuments.Add(SplitedLine)
                     i = i + 1
                 End If
             End While
@@ -61,12 +61,11 @@ Public Class BankKbcImportData
                         SqlStatement = insert & values & " VALUES " & line
                         Dim cmd As OleDbCommand = dbConnection.CreateCommand
                         cmd.CommandText = SqlStatement
-                        ' A failing insert is swallowed for that row only, so the remaining rows
-                        ' are still inserted and the function returns True.
+                        ' A failing insert skips that row only, so the remaining rows are still
+                        ' inserted, and the function then returns False.
                         Try
                             cmd.ExecuteNonQuery()
                         Catch ex As Exception
-                            Dim errorText As String
                             errorText = ex.ToString
                         End Try
                     End If
@@ -78,22 +77,26 @@ Public Class BankKbcImportData
             Return False
         End Try
 
-        Return True
+        Return errorText Is Nothing
     End Function
 
     Public Shared Function ImportKeytradeFile(stream As StreamReader, connectionString As String)
         Dim SqlStatement As String
 
-        Dim allDocuments(50) As String
+        Dim allDocuments As New List(Of String)
         Dim line As String
         Dim i As Integer
         i = 0
         Try
             While Not stream.EndOfStream()
                 line = stream.ReadLine
-                Dim SplitedLine As String = AddLine(line.Split(";"))
+                Dim velden() As String = line.Split(";")
+                ' A row of 7 fields (Extractnummer;Datum;Valuta;Omschrijving;Bedrag;Munt;Rekening) is
+                ' put in the order of the 18 columns; the others get an empty value (0 for an amount).
+                If velden.Length = 7 Then velden = {velden(6), "", "", velden(5), velden(0), velden(1), velden(3), velden(2), velden(4), "", "", "", "", "", "", "", "", ""}
+                Dim SplitedLine As String = AddLine(velden)
                 If SplitedLine <> "" Then
-                    allDocuments(i) = SplitedLine
+                    allDocuments.Add(SplitedLine)
                     i = i + 1
                 End If
             End While

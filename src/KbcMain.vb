@@ -197,6 +197,7 @@ Public Class KbcMain
 
     Private Sub BtnLoadData_Click(sender As Object, e As EventArgs) Handles btnLoadData.Click
         Dim value = ListBoxDownloads.SelectedValue
+        If ListBoxDownloads.SelectedItem Is Nothing Then Return
         Dim bestand = downloadFolder + "\\" + ListBoxDownloads.SelectedItem
         If (LoadData(bestand)) Then
             MsgBox("Data werd successvol opgeslagen")
@@ -353,6 +354,8 @@ Public Class KbcMain
 
             MsgBox(ex.Message)
             Return 0
+        Finally
+            da.Connection.Close()
         End Try
 
     End Function

@@ -65,6 +65,13 @@ Public Class DownloadsTests
         Assert.Equal("BE55 6666 7777 8888", rows(0).RekeningNummer)
         Assert.Equal(-1000.5D, rows(0).Bedrag)
         Assert.Equal(8999.5D, rows(0).Saldo)
+        ' A row with the header's 7 fields.
+        file = data.Download("extract.csv", KeytradeHeader, "13;11/01/2024;11/01/2024;Dividend;250,25;USD;BE55666677778888")
+        Assert.True(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
+        Dim extract = data.Stored().Last()
+        Assert.Equal({"BE55 6666 7777 8888", "USD", "Dividend"}, {extract.RekeningNummer, extract.Munt, extract.Omschrijving})
+        Assert.Equal(13, extract.Afschriftnummer)
+        Assert.Equal(250.25D, extract.Bedrag)
     End Sub
 
     <Fact>
@@ -75,9 +82,9 @@ Public Class DownloadsTests
     End Sub
 
     <Fact>
-    Public Sub KbcImportSkipsARowWhoseInsertFailsAndStoresTheOthers()
+    Public Sub KbcImportStoresTheOtherRowsWhenAnInsertFailsAndReportsFailure()
         Dim file As String = data.Download("kbc.csv", KbcHeader, KbcRow("Eerste"), "te;kort", KbcRow("Derde"))
-        Assert.True(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
+        Assert.False(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
         Assert.Equal({"Eerste", "Derde"}, data.Stored().Select(Function(row) row.Naam))
     End Sub
 
@@ -89,10 +96,10 @@ Public Class DownloadsTests
     End Sub
 
     <Fact>
-    Public Sub KbcImportOfMoreThan51RowsStoresNothingAndFails()
+    Public Sub KbcImportStoresMoreThan51Rows()
         Dim file As String = data.Download("kbc.csv", {KbcHeader}.Concat(Enumerable.Range(1, 52).Select(Function(i) KbcRow("Rij " & i))).ToArray())
-        Assert.False(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
-        Assert.Empty(data.Stored())
+        Assert.True(BankKbcImportData.ImportFile(file, TestData.ConnectionString))
+        Assert.Equal(52, data.Stored().Count)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
