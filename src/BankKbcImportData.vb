@@ -36,15 +36,12 @@ Public Class BankKbcImportData
 
         Dim allDocuments As New List(Of String)
         Dim line As String
-        Dim i As Integer
-        i = 0
         Try
             While Not stream.EndOfStream()
                 line = stream.ReadLine
                 Dim SplitedLine As String = AddLine(line.Split(";"))
                 If SplitedLine IsNot Nothing And SplitedLine <> "" Then
                     allDocuments.Add(SplitedLine)
-                    i = i + 1
                 End If
             End While
             stream.Close()
@@ -85,8 +82,6 @@ Public Class BankKbcImportData
 
         Dim allDocuments As New List(Of String)
         Dim line As String
-        Dim i As Integer
-        i = 0
         Try
             While Not stream.EndOfStream()
                 line = stream.ReadLine
@@ -97,7 +92,6 @@ Public Class BankKbcImportData
                 Dim SplitedLine As String = AddLine(velden)
                 If SplitedLine <> "" Then
                     allDocuments.Add(SplitedLine)
-                    i = i + 1
                 End If
             End While
             stream.Close()
