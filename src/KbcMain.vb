@@ -80,7 +80,7 @@ Public Class KbcMain
     <System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>
     Public Property ConnectionString As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub KbcMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("mis.NET.Framework.My.MySettings.misFIMConnectionString")?.ConnectionString
         Dim ConnectionStringODBC As String = System.Configuration.ConfigurationManager.ConnectionStrings("mis.NET.Framework.My.MySettings.misFIMConnectionStringODBC")?.ConnectionString
 
@@ -150,7 +150,7 @@ Public Class KbcMain
         AboutBox.ShowDialog()
     End Sub
 
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub KbcMain_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         DataGridView1.Width = Me.Width - SplitContainer1.Panel1.Width - 25
         DataGridView1.Height = Me.Height - 75
 
