@@ -62,7 +62,7 @@ Partial Class KbcMain
         Me.MisFIM_KBC_Transfers = New mis.NET.Framework.misFIM_KBC_Transfers()
         Me.Tbl_COPFIM_TRNKBC_KBCTableAdapter = New mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter()
         Me.MisFIMKBCTransfersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.CopfiM_TRNKBC_KBCTableAdapter1 = New mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter()
+        Me.COPFIM_TRNKBC_KBCTableAdapter1 = New mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer1.Panel1.SuspendLayout()
@@ -441,9 +441,9 @@ Partial Class KbcMain
         Me.MisFIMKBCTransfersBindingSource.DataMember = "tbl_COPFIM_TRNKBC_KBC"
         Me.MisFIMKBCTransfersBindingSource.DataSource = GetType(mis.NET.Framework.misFIM_KBC_Transfers)
         '
-        'CopfiM_TRNKBC_KBCTableAdapter1
+        'COPFIM_TRNKBC_KBCTableAdapter1
         '
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.ClearBeforeFill = True
+        Me.COPFIM_TRNKBC_KBCTableAdapter1.ClearBeforeFill = True
         '
         'KbcMain
         '
@@ -491,7 +491,7 @@ Partial Class KbcMain
     Friend WithEvents cbRekeningNummers As System.Windows.Forms.ComboBox
     Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents btnRefresh As Button
-    Friend WithEvents CopfiM_TRNKBC_KBCTableAdapter1 As mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter
+    Friend WithEvents COPFIM_TRNKBC_KBCTableAdapter1 As mis.NET.Framework.misFIM_KBC_TransfersTableAdapters.tbl_COPFIM_TRNKBC_KBCTableAdapter
     Friend WithEvents DataSetMisFIIM1 As mis.NET.Framework.misFIM_KBC_Transfers
     Friend WithEvents KBCIDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents RekeningNummerDataGridViewTextBoxColumn As DataGridViewTextBoxColumn

@@ -93,8 +93,8 @@ Public Class KbcMain
         'Probleem is echter dat de eerste request nooit zal falen
         Me.Tbl_COPFIM_TRNKBC_KBCTableAdapter.Connection.ConnectionString = ConnectionString
 
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.Connection.ConnectionString = ConnectionString
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.Fill(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC)
+        Me.COPFIM_TRNKBC_KBCTableAdapter1.Connection.ConnectionString = ConnectionString
+        Me.COPFIM_TRNKBC_KBCTableAdapter1.Fill(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC)
 
 
         downloadFolder = getDownloadsFolder()
@@ -369,7 +369,7 @@ Public Class KbcMain
     Private Sub cbRekeningNummers_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbRekeningNummers.SelectedIndexChanged
         Dim updatedBox As ComboBox = CType(sender, ComboBox)
 
-        Me.CopfiM_TRNKBC_KBCTableAdapter1.FillByRekeningNummer(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC, updatedBox.SelectedValue)
+        Me.COPFIM_TRNKBC_KBCTableAdapter1.FillByRekeningNummer(Me.DataSetMisFIIM1.tbl_COPFIM_TRNKBC_KBC, updatedBox.SelectedValue)
 
     End Sub
 
