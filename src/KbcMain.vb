@@ -103,10 +103,10 @@ Public Class KbcMain
         If System.IO.Directory.Exists(specialFolder) Then
         End If
 
-        Dim Lines() = IO.Directory.GetFiles(downloadFolder)
+        Dim files() = IO.Directory.GetFiles(downloadFolder)
 
-        For lineNr As Integer = 0 To Lines.Length - 1 Step 1
-            AddFileToListBox(Lines(lineNr))
+        For fileNr As Integer = 0 To files.Length - 1 Step 1
+            AddFileToListBox(files(fileNr))
         Next
 
         DataGridView1.Width = Me.Width - SplitContainer1.Panel1.Width - 25
@@ -380,10 +380,10 @@ Public Class KbcMain
 
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
 
-        Dim Lines() = IO.Directory.GetFiles(downloadFolder)
+        Dim files() = IO.Directory.GetFiles(downloadFolder)
         ListBoxDownloads.Items.Clear()
-        For lineNr As Integer = 0 To Lines.Length - 1 Step 1
-            AddFileToListBox(Lines(lineNr))
+        For fileNr As Integer = 0 To files.Length - 1 Step 1
+            AddFileToListBox(files(fileNr))
         Next
 
     End Sub
