@@ -196,7 +196,6 @@ Public Class KbcMain
 
 
     Private Sub BtnLoadData_Click(sender As Object, e As EventArgs) Handles btnLoadData.Click
-        Dim value = ListBoxDownloads.SelectedValue
         If ListBoxDownloads.SelectedItem Is Nothing Then Return
         Dim bestand = downloadFolder + "\\" + ListBoxDownloads.SelectedItem
         If (LoadData(bestand)) Then
