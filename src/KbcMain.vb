@@ -36,9 +36,9 @@ Public Class KbcMain
                             ElseIf Decimal.TryParse(veld, decValue) Then
                                 w.WriteFieldValue(CStr(decValue))
                             Else
-                                Dim in1 As String = Replace(veld, ".", ",")
+                                Dim commaValue As String = Replace(veld, ".", ",")
                                 Dim decValue2 As Decimal
-                                If Decimal.TryParse(in1, decValue2) Then
+                                If Decimal.TryParse(commaValue, decValue2) Then
                                     w.WriteFieldValue(decValue2.ToString("C2"))
                                 Else
                                     If veld = True Then
