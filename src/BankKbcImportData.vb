@@ -130,7 +130,7 @@ Public Class BankKbcImportData
         values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, ""Rekening tegenpartij"" ," & """Naam tegenpartij""" & ", ""BIC code tegenpartij""" & ", ""Adres tegenpartij""" & ", ""gestructureerde mededeling""" & ", ""vrije mededeling"")"
         returnValue = ""
         Dim counter As Integer = 0
-        Dim sequence As String = "'"
+        Dim quote As String = "'"
         For Each veld In velden
             counter = counter + 1
             ' Only the first 18 fields are used and extra fields are dropped. Their order must
@@ -149,9 +149,9 @@ Public Class BankKbcImportData
                             part2 = veld.ToString.Substring(4, 4)
                             part3 = veld.ToString.Substring(8, 4)
                             part4 = veld.ToString.Substring(12, 4)
-                            returnValue = returnValue & sequence & part1 & " " & part2 & " " & part3 & " " & part4 & sequence
+                            returnValue = returnValue & quote & part1 & " " & part2 & " " & part3 & " " & part4 & quote
                         Else
-                            returnValue = returnValue & sequence & EscapeQuotes(Trim(veld)) & sequence
+                            returnValue = returnValue & quote & EscapeQuotes(Trim(veld)) & quote
                         End If
                     Case 5
                         returnValue = returnValue & GetNumber(Trim(veld))
@@ -160,9 +160,9 @@ Public Class BankKbcImportData
                         ' Double quotes are removed, and the text is cut to 255 characters.
                         tmp = GetSpecialString2(veld)
                         If tmp.Length <= 255 Then
-                            returnValue = returnValue & sequence & EscapeQuotes(GetSpecialString2(veld)) & sequence
+                            returnValue = returnValue & quote & EscapeQuotes(GetSpecialString2(veld)) & quote
                         Else
-                            returnValue = returnValue & sequence & EscapeQuotes(Left(GetSpecialString2(veld), 255)) & sequence
+                            returnValue = returnValue & quote & EscapeQuotes(Left(GetSpecialString2(veld), 255)) & quote
                         End If
                     ' Amounts accept a comma as the decimal sign, and a blank amount becomes 0.
                     Case 9
@@ -174,9 +174,9 @@ Public Class BankKbcImportData
                     Case 12
                         returnValue = returnValue + GetValuta(veld)
                     Case 18
-                        returnValue = returnValue & sequence & EscapeQuotes(GetSpecialString2(veld)) & sequence
+                        returnValue = returnValue & quote & EscapeQuotes(GetSpecialString2(veld)) & quote
                     Case Else
-                        returnValue = returnValue & sequence & EscapeQuotes(Trim(veld)) & sequence
+                        returnValue = returnValue & quote & EscapeQuotes(Trim(veld)) & quote
                 End Select
             End If
         Next
