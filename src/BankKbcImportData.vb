@@ -34,28 +34,28 @@ Public Class BankKbcImportData
         Dim SqlStatement As String
         Dim errorText As String = Nothing
 
-        Dim allDocuments As New List(Of String)
+        Dim allRowValues As New List(Of String)
         Dim line As String
         Try
             While Not stream.EndOfStream()
                 line = stream.ReadLine
-                Dim SplitedLine As String = AddLine(line.Split(";"))
-                If SplitedLine IsNot Nothing And SplitedLine <> "" Then
-                    allDocuments.Add(SplitedLine)
+                Dim rowValues As String = AddLine(line.Split(";"))
+                If rowValues IsNot Nothing And rowValues <> "" Then
+                    allRowValues.Add(rowValues)
                 End If
             End While
             stream.Close()
             'insert Row
             Dim insert As String
-            Dim values As String
+            Dim columns As String
             insert = "insert into tbl_COPFIM_TRNKBC_KBC "
-            values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
+            columns = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
 
             Using dbConnection = New OleDbConnection(connectionString)
                 dbConnection.Open()
-                For Each line In allDocuments
+                For Each line In allRowValues
                     If line <> "" Then
-                        SqlStatement = insert & values & " VALUES " & line
+                        SqlStatement = insert & columns & " VALUES " & line
                         Dim cmd As OleDbCommand = dbConnection.CreateCommand
                         cmd.CommandText = SqlStatement
                         ' A failing insert skips that row only, so the remaining rows are still
@@ -80,7 +80,7 @@ Public Class BankKbcImportData
     Public Shared Function ImportKeytradeFile(stream As StreamReader, connectionString As String)
         Dim SqlStatement As String
 
-        Dim allDocuments As New List(Of String)
+        Dim allRowValues As New List(Of String)
         Dim line As String
         Try
             While Not stream.EndOfStream()
@@ -89,23 +89,23 @@ Public Class BankKbcImportData
                 ' A row of 7 fields (Extractnummer;Datum;Valuta;Omschrijving;Bedrag;Munt;Rekening) is
                 ' put in the order of the 18 columns; the others get an empty value (0 for an amount).
                 If velden.Length = 7 Then velden = {velden(6), "", "", velden(5), velden(0), velden(1), velden(3), velden(2), velden(4), "", "", "", "", "", "", "", "", ""}
-                Dim SplitedLine As String = AddLine(velden)
-                If SplitedLine <> "" Then
-                    allDocuments.Add(SplitedLine)
+                Dim rowValues As String = AddLine(velden)
+                If rowValues <> "" Then
+                    allRowValues.Add(rowValues)
                 End If
             End While
             stream.Close()
             'insert Row
             Dim insert As String
-            Dim values As String
+            Dim columns As String
             insert = "insert into tbl_COPFIM_TRNKBC_KBC "
-            values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
+            columns = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, [Rekening tegenpartij],[Naam tegenpartij], [BIC code tegenpartij], [Adres tegenpartij], [gestructureerde mededeling], [vrije mededeling])"
 
             Using dbConnection = New OleDbConnection(connectionString)
                 dbConnection.Open()
-                For Each line In allDocuments
+                For Each line In allRowValues
                     If line <> "" Then
-                        SqlStatement = insert & values & " VALUES " & line
+                        SqlStatement = insert & columns & " VALUES " & line
                         Dim cmd As OleDbCommand = dbConnection.CreateCommand
                         cmd.CommandText = SqlStatement
                         ' Unlike the KBC import, a failing insert ends the whole import with
@@ -124,10 +124,10 @@ Public Class BankKbcImportData
 
     Private Shared Function AddLine(velden() As Object) As Object
         Dim insert As String
-        Dim values As String
+        Dim columns As String
         Dim returnValue As String
         insert = "insert into tbl_COPFIM_TRNKBC_KBC "
-        values = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, ""Rekening tegenpartij"" ," & """Naam tegenpartij""" & ", ""BIC code tegenpartij""" & ", ""Adres tegenpartij""" & ", ""gestructureerde mededeling""" & ", ""vrije mededeling"")"
+        columns = "(RekeningNummer, Rubrieknaam, Naam, Munt, Afschriftnummer, Datum, Omschrijving, Valuta, Bedrag, Saldo, Credit, Debet, ""Rekening tegenpartij"" ," & """Naam tegenpartij""" & ", ""BIC code tegenpartij""" & ", ""Adres tegenpartij""" & ", ""gestructureerde mededeling""" & ", ""vrije mededeling"")"
         returnValue = ""
         Dim counter As Integer = 0
         Dim quote As String = "'"
