@@ -8,7 +8,7 @@ Public Class DownloadsTests
     Private ReadOnly data As New TestData()
 
     Private Shared Function KbcRow(ByVal naam As String, Optional ByVal omschrijving As String = "Betaling", Optional ByVal bedrag As String = "-12,50") As String
-        Return "BE68539007547034;Zichtrekening;" & naam & ";EUR;2023001;02/01/2023;" & omschrijving & ";02/01/2023;" & bedrag & ";1234,56;;" & bedrag & ";BE11222233334444;Winkel;KREDBEBB;Straat 1;+++090/9337/55493+++;""vrij"""
+        Return "BE68539007547034;Zichtrekening;" & naam & ";EUR;2023001;15/01/2023;" & omschrijving & ";15/01/2023;" & bedrag & ";1234,56;;" & bedrag & ";BE11222233334444;Winkel;KREDBEBB;Straat 1;+++090/9337/55493+++;""vrij"""
     End Function
 
     Private Shared Function KeytradeRow(ByVal naam As String) As String
@@ -46,6 +46,7 @@ Public Class DownloadsTests
         Assert.Equal(2, rows.Count)
         Assert.Equal("BE68 5390 0754 7034", rows(0).RekeningNummer)
         Assert.Equal("O'Neill", rows(0).Naam)
+        Assert.Equal(#1/15/2023#, rows(0).Datum)
         Assert.Equal("Zegt hallo", rows(0).Omschrijving)
         Assert.Equal(-12.5D, rows(0).Bedrag)
         Assert.Equal(1234.56D, rows(0).Saldo)

@@ -58,9 +58,10 @@ Public Class MenuTests
         Assert.Equal(2, lines.Length)
         Dim fields As String() = lines(0).Split(","c)
         Assert.Equal({"1", "BE68 5390 0754 7034", "Rubriek", "Eerste", "EUR", "7"}, fields.Take(6))
-        Assert.Equal("-1", fields(11))
-        Assert.Equal("", fields(17))
-        Assert.Equal("0", lines(1).Split(","c)(11))
+        ' Amounts have a decimal comma, as on a Belgian Windows: Bedrag -12,5 and Debet 12,5 take two pieces each.
+        Assert.Equal({"-12", "5", "100", "-1"}, fields.Skip(9).Take(4))
+        Assert.Equal("", fields(19))
+        Assert.Equal("0", lines(1).Split(","c)(12))
         Assert.Equal("Tweede", lines(1).Split(","c)(3))
     End Sub
 
